@@ -1,0 +1,4 @@
+Public Class CatForm
+    Public Property Name As String
+    Public Property Level As Integer
+End Class
