@@ -92,7 +92,6 @@ Public Class FeatureDefine
     ''' Builds a new entry on each call, so a caller changing it affects no other.
     ''' </summary>
     Public Shared Function GetCatNullForm() As CatForm
-        Dim item As New CatForm With {.Name = "--", .Level = 0}
-        Return item
+        Return New CatForm With {.Name = "--", .Level = 0}
     End Function
 End Class
